@@ -61,8 +61,11 @@ Public Class Form1
 
     Private WithEvents ReduceMemory As Timer
     Private Sub ReduceMemory_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles ReduceMemory.Tick
-        System.Diagnostics.Process.GetCurrentProcess.MinWorkingSet = New IntPtr(5) '回收未使用的内存
-        System.Diagnostics.Process.GetCurrentProcess.MinWorkingSet = New IntPtr(5) '回收未使用的内存
+        Try
+            System.Diagnostics.Process.GetCurrentProcess.MinWorkingSet = New IntPtr(5) '回收未使用的内存
+            System.Diagnostics.Process.GetCurrentProcess.MinWorkingSet = New IntPtr(5) '回收未使用的内存
+        Catch exp As Exception
+        End Try
     End Sub
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

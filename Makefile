@@ -1,0 +1,23 @@
+# make build: the program, the kernel32 stand-in beside it and a copy of mono named QQClear
+# make run:   starts the program as a Windows user starts QQClear.exe
+# make test:  builds everything and runs all tests under Xvfb
+OUT = src/bin/Debug/net48
+TESTS = tests/bin/Debug/net48
+RUNNER = $(HOME)/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe
+export MONO_IOMAP = all
+export PATH := $(CURDIR)/stubs:$(PATH)
+
+build:
+	dotnet build src/QQClear.vbproj -nologo -v q
+	gcc -shared -fPIC -o $(OUT)/libkernel32.so stubs/kernel32.c
+	cp --remove-destination /usr/bin/mono-sgen $(OUT)/QQClear
+
+run: build
+	cd $(OUT) && ./QQClear QQClear.exe
+
+test: build
+	dotnet build tests/QQClear.Tests.vbproj -nologo -v q
+	cp --remove-destination $(OUT)/libkernel32.so $(OUT)/QQClear $(TESTS)/
+	cd $(TESTS) && xvfb-run -a -s "-screen 0 1024x768x24" mono $(RUNNER) QQClear.Tests.dll -parallel none
+
+.PHONY: build run test
