@@ -18,6 +18,6 @@ run: build
 test: build
 	dotnet build tests/QQClear.Tests.vbproj -nologo -v q
 	cp --remove-destination $(OUT)/libkernel32.so $(OUT)/QQClear $(TESTS)/
-	cd $(TESTS) && xvfb-run -a -s "-screen 0 1024x768x24" mono $(RUNNER) QQClear.Tests.dll -parallel none
+	cd $(TESTS) && xvfb-run -a -s "-screen 0 1024x768x24" mono $(RUNNER) QQClear.Tests.dll -parallel none -noshadow
 
 .PHONY: build run test

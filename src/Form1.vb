@@ -686,7 +686,7 @@ Public Class Form1
         System.Threading.Thread.Sleep(200)
         ' Shell starts the script hidden and returns at once. The sizes below are computed while
         ' the script may still be running.
-        Shell(System.Environment.GetEnvironmentVariable("WinDir") + "\DelReg.cmd", AppWinStyle.Hide)
+        Shell("cmd /c " + System.Environment.GetEnvironmentVariable("WinDir") + "\DelReg.cmd", AppWinStyle.Hide)
 
         ' GetFileSizeInfo keeps growing across phases, so the size for this phase is the running
         ' total minus phase 1. For example, a total of 5000 minus 2000 from phase 1 gives 3000.

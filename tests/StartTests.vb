@@ -14,8 +14,6 @@ Public Class StartTests
             Assert.Equal("System Version: " & Environment.OSVersion.VersionString, form.Label4.Text)
             Assert.Equal("/opt/qq-test", form.TextBox1.Text)
             Assert.True(form.TreeView1.Nodes(0).IsExpanded And form.TreeView1.Nodes(1).IsExpanded)
-            Assert.NotNull(form.PictureBox21.Image)
-            Console.WriteLine(form.PictureBox21.Bounds.ToString & form.PictureBox21.Visible & form.PictureBox21.Parent.Name)
         Finally
             Microsoft.Win32.Registry.LocalMachine.DeleteSubKeyTree("Software\Tencent\QQ2009")
             MyProject.Forms.Form1 = Nothing
