@@ -9,15 +9,21 @@ export PATH := $(CURDIR)/stubs:$(PATH)
 
 build:
 	dotnet build src/QQClear.vbproj -nologo -v q
-	gcc -shared -fPIC -o $(OUT)/libkernel32.so stubs/kernel32.c
-	cp --remove-destination /usr/bin/mono-sgen $(OUT)/QQClear
+	$(MAKE) $(OUT)/libkernel32.so $(OUT)/QQClear
+
+# Mono lists a process under the name of the program file it runs, so a running copy is kept.
+$(OUT)/QQClear:
+	cp /usr/bin/mono-sgen $@
+
+$(OUT)/libkernel32.so: stubs/kernel32.c
+	gcc -shared -fPIC -o $@ $<
 
 run: build
 	cd $(OUT) && ./QQClear QQClear.exe
 
 test: build
 	dotnet build tests/QQClear.Tests.vbproj -nologo -v q
-	cp --remove-destination $(OUT)/libkernel32.so $(OUT)/QQClear $(TESTS)/
+	cp $(OUT)/libkernel32.so $(TESTS)/
 	cd $(TESTS) && xvfb-run -a -s "-screen 0 1024x768x24" mono $(RUNNER) QQClear.Tests.dll -parallel none -noshadow
 
 .PHONY: build run test

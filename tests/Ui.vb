@@ -3,7 +3,7 @@ Imports System.Reflection
 ''' <summary>Raises events on real controls, as a user's click or mouse press would.</summary>
 Module Ui
     Public Sub Raise(control As Control, method As String, args As EventArgs)
-        GetType(Control).GetMethod(method, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(control, New Object() {args})
+        control.GetType().GetMethod(method, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(control, New Object() {args})
     End Sub
 
     Public Sub Click(control As Control)
