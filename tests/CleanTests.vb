@@ -1,7 +1,3 @@
-Imports System.IO
-Imports Microsoft.Win32
-Imports QQClear.My
-
 Public Class CleanTests
     Implements IDisposable
 

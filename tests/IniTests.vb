@@ -1,5 +1,3 @@
-Imports System.IO
-
 Public Class IniTests
     Private ReadOnly form As New QQClear.Form1
     Private ReadOnly folder As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "qqclear-ini-" & Guid.NewGuid().ToString("N"))).FullName

@@ -1,5 +1,3 @@
-Imports System.IO
-
 Public Class SecondStartTests
 
     ''' <summary>Starts the program with the README's start command.</summary>

@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ''' <summary>Raises events on real controls, as a user's click or mouse press would.</summary>
 Module Ui
     Public Sub Raise(control As Control, method As String, args As EventArgs)

@@ -1,5 +1,3 @@
-Imports QQClear.My
-
 Public Class WindowTests
     Implements IDisposable
 
