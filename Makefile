@@ -6,6 +6,10 @@ TESTS = tests/bin/Debug/net48
 RUNNER = $(HOME)/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe
 export MONO_IOMAP = all
 export PATH := $(CURDIR)/stubs:$(PATH)
+# With no sound card, ALSA plays to its null device (stubs/asound.conf).
+ifeq ($(wildcard /dev/snd),)
+export ALSA_CONFIG_PATH = $(CURDIR)/stubs/asound.conf
+endif
 
 build:
 	dotnet build src/QQClear.vbproj -nologo -v q
