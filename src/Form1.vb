@@ -108,6 +108,7 @@ Public Class Form1
             Dim regKey As Microsoft.Win32.RegistryKey
             regKey = regk.OpenSubKey("Software\Tencent\QQ2009\", True)
             TextBox1.Text = regKey.GetValue("Install")
+            regKey.Close()
             regk.Close()
         Catch exception As Exception
         End Try
@@ -463,24 +464,30 @@ Public Class Form1
             Exit Sub
         End If
         Dim Files As System.Collections.ObjectModel.ReadOnlyCollection(Of String)
-        Files = My.Computer.FileSystem.GetFiles(path, method, tpf)
+        ' A folder that the user may not list, such as a protected Windows folder, is skipped too.
+        Try
+            Files = My.Computer.FileSystem.GetFiles(path, method, tpf)
+        Catch exp As UnauthorizedAccessException
+            Exit Sub
+        End Try
         Dim f As IO.FileInfo
         ProgressBar1.Value = 0
         ' Maximum follows the file count for this one folder. An empty folder gives Maximum 0, and
         ' the loop body never runs.
         ProgressBar1.Maximum = Files.Count
         Dim i As Integer = 0
-        GetFileCount += Files.Count
         For Each VarFiles As String In Files
             f = New IO.FileInfo(VarFiles)	'打开文件
             i = i + 1
             ProgressBar1.Value = i
             ' The length is read before the delete, because the size can no longer be read once
-            ' the file is gone.
-            GetFileSizeInfo += f.Length		'计算已空间
+            ' the file is gone. A file that is gone already or that cannot be deleted is not counted.
             Try
-                GetFileName += VarFiles + vbCrLf
+                Dim size As Long = f.Length
                 My.Computer.FileSystem.DeleteFile(VarFiles)		'删除文件
+                GetFileSizeInfo += size		'计算已空间
+                GetFileName += VarFiles + vbCrLf
+                GetFileCount += 1
             Catch exp As Exception
             End Try
         Next
@@ -606,11 +613,11 @@ Public Class Form1
         ' 2048 bytes shows "2KB". 1023 bytes shows "1023B".
         GetFileSize1 = GetFileSizeInfo
         If (GetFileSize1 >= 1024 And GetFileSize1 < 1048576) Then
-            Label6.Text = "共清理 " + CStr(Int(GetFileSize1 / 1024)) + "KB 垃圾 用时 " + CStr(Now.Subtract(t).Seconds + 1) + " 秒"
+            Label6.Text = "共清理 " + CStr(Int(GetFileSize1 / 1024)) + "KB 垃圾 用时 " + CStr(Int(Now.Subtract(t).TotalSeconds) + 1) + " 秒"
         ElseIf (GetFileSize1 >= 1048576) Then
-            Label6.Text = "共清理 " + CStr(Int(GetFileSize1 / 1048576)) + "MB 垃圾 用时 " + CStr(Now.Subtract(t).Seconds + 1) + " 秒"
+            Label6.Text = "共清理 " + CStr(Int(GetFileSize1 / 1048576)) + "MB 垃圾 用时 " + CStr(Int(Now.Subtract(t).TotalSeconds) + 1) + " 秒"
         Else
-            Label6.Text = "共清理 " + CStr(GetFileSize1) + "B 垃圾 用时 " + CStr(Now.Subtract(t).Seconds + 1) + " 秒"
+            Label6.Text = "共清理 " + CStr(GetFileSize1) + "B 垃圾 用时 " + CStr(Int(Now.Subtract(t).TotalSeconds) + 1) + " 秒"
         End If
 
         ' DelFiles reset Maximum to its own file count, so the bar is set back to 0..100 here.
@@ -679,28 +686,34 @@ Public Class Form1
         ' The script text comes from the String1 resource. It is written in the system ANSI code
         ' page so that cmd.exe reads it in the encoding it expects. The False argument overwrites
         ' any earlier copy of the file.
-        sw = New IO.StreamWriter(System.Environment.GetEnvironmentVariable("WinDir") + "\DelReg.cmd", False, System.Text.Encoding.Default)
-        sw.Write(resPackage.GetObject("String1"))
-        sw.Flush()
-        sw.Close()
-        System.Threading.Thread.Sleep(200)
-        ' Shell starts the script hidden and returns at once. The sizes below are computed while
-        ' the script may still be running.
-        Shell("cmd /c " + System.Environment.GetEnvironmentVariable("WinDir") + "\DelReg.cmd", AppWinStyle.Hide)
+        ' A user who may not write to the Windows folder gets no script, and the run goes on.
+        Dim cmdId As Integer
+        Try
+            sw = New IO.StreamWriter(System.Environment.GetEnvironmentVariable("WinDir") + "\DelReg.cmd", False, System.Text.Encoding.Default)
+            sw.Write(resPackage.GetObject("String1"))
+            sw.Flush()
+            sw.Close()
+            System.Threading.Thread.Sleep(200)
+            ' Shell starts the script hidden and returns at once. The sizes below are computed while
+            ' the script may still be running.
+            cmdId = Shell("cmd /c " + System.Environment.GetEnvironmentVariable("WinDir") + "\DelReg.cmd", AppWinStyle.Hide)
+        Catch exp As UnauthorizedAccessException
+        End Try
 
         ' GetFileSizeInfo keeps growing across phases, so the size for this phase is the running
         ' total minus phase 1. For example, a total of 5000 minus 2000 from phase 1 gives 3000.
         GetFileSize2 = GetFileSizeInfo - GetFileSize1
         If (GetFileSize2 >= 1024 And GetFileSize2 < 1048576) Then
-            Label7.Text = "共清理 " + CStr(Int(GetFileSize2 / 1024)) + "KB 垃圾 用时 " + CStr(Now.Subtract(t).Seconds + 1) + " 秒"
+            Label7.Text = "共清理 " + CStr(Int(GetFileSize2 / 1024)) + "KB 垃圾 用时 " + CStr(Int(Now.Subtract(t).TotalSeconds) + 1) + " 秒"
         ElseIf (GetFileSize2 >= 1048576) Then
-            Label7.Text = "共清理 " + CStr(Int(GetFileSize2 / 1048576)) + "MB 垃圾 用时 " + CStr(Now.Subtract(t).Seconds + 1) + " 秒"
+            Label7.Text = "共清理 " + CStr(Int(GetFileSize2 / 1048576)) + "MB 垃圾 用时 " + CStr(Int(Now.Subtract(t).TotalSeconds) + 1) + " 秒"
         Else
-            Label7.Text = "共清理 " + CStr(GetFileSize2) + "B 垃圾 用时 " + CStr(Now.Subtract(t).Seconds + 1) + " 秒"
+            Label7.Text = "共清理 " + CStr(GetFileSize2) + "B 垃圾 用时 " + CStr(Int(Now.Subtract(t).TotalSeconds) + 1) + " 秒"
         End If
 
         Try
-            Dim myProcess As Process() = Process.GetProcessesByName("cmd")
+            ' Only the script's own cmd is ended, never a command prompt that the user has open.
+            Dim myProcess As Process() = Array.FindAll(Process.GetProcessesByName("cmd"), Function(p) p.Id = cmdId)
             If myProcess.Length > 0 Then
                 myProcess(0).Kill()
             End If
@@ -775,11 +788,11 @@ Public Class Form1
         ' = 4000.
         GetFileSize3 = GetFileSizeInfo - GetFileSize1 - GetFileSize2
         If (GetFileSize3 >= 1024 And GetFileSize3 < 1048576) Then
-            Label9.Text = "共清理 " + CStr(Int(GetFileSize3 / 1024)) + "KB 垃圾 用时 " + CStr(Now.Subtract(t).Seconds + 1) + " 秒"
+            Label9.Text = "共清理 " + CStr(Int(GetFileSize3 / 1024)) + "KB 垃圾 用时 " + CStr(Int(Now.Subtract(t).TotalSeconds) + 1) + " 秒"
         ElseIf (GetFileSize3 >= 1048576) Then
-            Label9.Text = "共清理 " + CStr(Int(GetFileSize3 / 1048576)) + "MB 垃圾 用时 " + CStr(Now.Subtract(t).Seconds + 1) + " 秒"
+            Label9.Text = "共清理 " + CStr(Int(GetFileSize3 / 1048576)) + "MB 垃圾 用时 " + CStr(Int(Now.Subtract(t).TotalSeconds) + 1) + " 秒"
         Else
-            Label9.Text = "共清理 " + CStr(GetFileSize3) + "B 垃圾 用时 " + CStr(Now.Subtract(t).Seconds + 1) + " 秒"
+            Label9.Text = "共清理 " + CStr(GetFileSize3) + "B 垃圾 用时 " + CStr(Int(Now.Subtract(t).TotalSeconds) + 1) + " 秒"
         End If
 
         If GetFileSizeInfo >= 1024 And GetFileSizeInfo < 1048576 Then

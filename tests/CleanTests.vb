@@ -107,4 +107,49 @@ Public Class CleanTests
         Assert.Contains("a.tmp", text)
         Assert.True(copyShown)
     End Sub
+
+    <Fact>
+    Public Sub CleanLeavesTheUsersOwnCommandPromptRunning()
+        Dim prompt = Path.Combine(root, "cmd")
+        System.IO.File.Copy("/bin/sleep", prompt)
+        Dim own = Process.Start(prompt, "5")
+
+        form.Button2.PerformClick()
+
+        Assert.False(own.HasExited)
+    End Sub
+
+    Private Declare Function seteuid Lib "libc" (uid As Integer) As Integer
+
+    <Fact>
+    Public Sub AStandardUsersCleanSkipsTheProtectedWindowsFoldersAndFinishes()
+        Dim junk = Put("user/AppData/Local/Temp/a.tmp"), prefetch = Put("c/Windows/prefetch/b.pf")
+        Process.Start("chown", "-R nobody " & root).WaitForExit()
+        Process.Start("chown", "root " & root & "/c/Windows " & root & "/c/Windows/prefetch").WaitForExit()
+        Process.Start("chmod", "700 " & root & "/c/Windows/prefetch").WaitForExit()
+        seteuid(65534)
+        Try
+            form.Button2.PerformClick()
+        Finally
+            seteuid(0)
+        End Try
+
+        Assert.False(System.IO.File.Exists(junk))
+        Assert.True(System.IO.File.Exists(prefetch))
+        Assert.True(form.Label18.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub AFileGoneBeforeItsSizeIsReadIsSkippedAndTheRunGoesOn()
+        Dim file = Put("user/AppData/Local/Temp/sub/a.tmp")
+        ' Through a linked folder the file is listed twice, so one name is gone when it is reached,
+        ' as a file that another program deletes.
+        Process.Start("ln", "-s sub " & root & "/user/AppData/Local/Temp/link").WaitForExit()
+
+        form.Button2.PerformClick()
+
+        Assert.False(System.IO.File.Exists(file))
+        Assert.StartsWith("共清理 10B 垃圾", form.Label7.Text)
+        Assert.True(form.Label18.Visible)
+    End Sub
 End Class
