@@ -456,8 +456,8 @@ Public Class Form1
     ''' </summary>
     ''' <param name="path">目录路径</param>
     ''' <param name="method">遍历方法 2-仅当前目录下的文件 3-包括子目录下所有文件</param>
-    ''' <param name="tpf">要遍历的文件类型，如：*.* *.exe</param>
-    Private Sub DelFiles(ByVal path As String, ByVal method As Integer, ByVal tpf As String)
+    ''' <param name="pattern">要遍历的文件类型，如：*.* *.exe</param>
+    Private Sub DelFiles(ByVal path As String, ByVal method As FileIO.SearchOption, ByVal pattern As String)
         ' A missing directory returns quietly. This lets callers pass the paths for every Windows
         ' layout and client layout without checking first.
         If System.IO.Directory.Exists(path) = False Then
@@ -466,7 +466,7 @@ Public Class Form1
         Dim Files As System.Collections.ObjectModel.ReadOnlyCollection(Of String)
         ' A folder that the user may not list, such as a protected Windows folder, is skipped too.
         Try
-            Files = My.Computer.FileSystem.GetFiles(path, method, tpf)
+            Files = My.Computer.FileSystem.GetFiles(path, method, pattern)
         Catch exp As UnauthorizedAccessException
             Exit Sub
         End Try
@@ -528,65 +528,65 @@ Public Class Form1
             Label2.Text = "正在清理:QQ临时文件,请稍后..."
 
             Try
-                DelFiles(System.Environment.GetEnvironmentVariable("UserProfile") & "\AppData\Roaming\Tencent\QQ\Temp", 3, "*.*")
+                DelFiles(System.Environment.GetEnvironmentVariable("UserProfile") & "\AppData\Roaming\Tencent\QQ\Temp", FileIO.SearchOption.SearchAllSubDirectories, "*.*")
             Catch exp As Exception
             End Try
             Try
-                DelFiles(System.Environment.GetEnvironmentVariable("UserProfile") & "\AppData\Roaming\Tencent\QQ\AuTemp", 3, "*.*")
+                DelFiles(System.Environment.GetEnvironmentVariable("UserProfile") & "\AppData\Roaming\Tencent\QQ\AuTemp", FileIO.SearchOption.SearchAllSubDirectories, "*.*")
             Catch exp As Exception
             End Try
 
             Label2.Text = "正在清理:QQ广告文件,请稍后..."
             Try
-                DelFiles(System.Environment.GetEnvironmentVariable("UserProfile") & "\AppData\Roaming\Tencent\QQ\Misc\com.tencent.advertisement", 3, "*.*")
+                DelFiles(System.Environment.GetEnvironmentVariable("UserProfile") & "\AppData\Roaming\Tencent\QQ\Misc\com.tencent.advertisement", FileIO.SearchOption.SearchAllSubDirectories, "*.*")
             Catch exp As Exception
             End Try
 
             Label2.Text = "正在清理:QQ空间垃圾文件,请稍后..."
             Try
-                DelFiles(System.Environment.GetEnvironmentVariable("UserProfile") & "\AppData\Roaming\Tencent\QQ\Misc\com.tencent.qzone", 3, "*.*")
+                DelFiles(System.Environment.GetEnvironmentVariable("UserProfile") & "\AppData\Roaming\Tencent\QQ\Misc\com.tencent.qzone", FileIO.SearchOption.SearchAllSubDirectories, "*.*")
             Catch exp As Exception
             End Try
 
             Label2.Text = "正在清理:QQ群的垃圾文件,请稍后..."
             Try
-                DelFiles(System.Environment.GetEnvironmentVariable("UserProfile") & "\AppData\Roaming\Tencent\QQ\Misc\GroupAlbumSnapshot", 3, "*.*")
+                DelFiles(System.Environment.GetEnvironmentVariable("UserProfile") & "\AppData\Roaming\Tencent\QQ\Misc\GroupAlbumSnapshot", FileIO.SearchOption.SearchAllSubDirectories, "*.*")
             Catch exp As Exception
             End Try
         Else
             Label2.Text = "正在清理:QQ临时文件,请稍后..."
             Try
-                DelFiles(System.Environment.GetEnvironmentVariable("UserProfile") & "\Application Data\Tencent\qq\Temp", 3, "*.*")
+                DelFiles(System.Environment.GetEnvironmentVariable("UserProfile") & "\Application Data\Tencent\qq\Temp", FileIO.SearchOption.SearchAllSubDirectories, "*.*")
             Catch exp As Exception
             End Try
 
             Try
-                DelFiles(System.Environment.GetEnvironmentVariable("UserProfile") & "\Application Data\Tencent\qq\AuTemp", 3, "*.*")
+                DelFiles(System.Environment.GetEnvironmentVariable("UserProfile") & "\Application Data\Tencent\qq\AuTemp", FileIO.SearchOption.SearchAllSubDirectories, "*.*")
             Catch exp As Exception
             End Try
 
             Label2.Text = "正在清理:QQ广告文件,请稍后..."
             Try
-                DelFiles(System.Environment.GetEnvironmentVariable("UserProfile") & "\Application Data\Tencent\qq\Misc\com.tencent.advertisement", 3, "*.*")
+                DelFiles(System.Environment.GetEnvironmentVariable("UserProfile") & "\Application Data\Tencent\qq\Misc\com.tencent.advertisement", FileIO.SearchOption.SearchAllSubDirectories, "*.*")
             Catch exp As Exception
             End Try
 
             Label2.Text = "正在清理:QQ空间垃圾文件,请稍后..."
             Try
-                DelFiles(System.Environment.GetEnvironmentVariable("UserProfile") & "\Application Data\Tencent\qq\Misc\com.tencent.qzone", 3, "*.*")
+                DelFiles(System.Environment.GetEnvironmentVariable("UserProfile") & "\Application Data\Tencent\qq\Misc\com.tencent.qzone", FileIO.SearchOption.SearchAllSubDirectories, "*.*")
             Catch exp As Exception
             End Try
 
             Label2.Text = "正在清理:QQ群的垃圾文件,请稍后..."
             Try
-                DelFiles(System.Environment.GetEnvironmentVariable("UserProfile") & "\Application Data\Tencent\qq\Misc\GroupAlbumSnapshot", 3, "*.*")
+                DelFiles(System.Environment.GetEnvironmentVariable("UserProfile") & "\Application Data\Tencent\qq\Misc\GroupAlbumSnapshot", FileIO.SearchOption.SearchAllSubDirectories, "*.*")
             Catch exp As Exception
             End Try
         End If
 
         Label2.Text = "正在清理:QQ铃声和QQ秀,请稍后..."
         Try
-            DelFiles(myPath & "\All Users\QQ\Misc", 3, "*.*")
+            DelFiles(myPath & "\All Users\QQ\Misc", FileIO.SearchOption.SearchAllSubDirectories, "*.*")
         Catch exp As Exception
         End Try
 
@@ -601,7 +601,7 @@ Public Class Form1
                     ' Change them together, or the phases will walk different sets of folders.
                     If Microsoft.VisualBasic.Right(strlist(j), 1) <> "s" Then
                         Label2.Text = "正在清理:QQ接收的所有文件,请稍后..."
-                        DelFiles(strlist(j) & "\FileRecv", 3, "*.*")
+                        DelFiles(strlist(j) & "\FileRecv", FileIO.SearchOption.SearchAllSubDirectories, "*.*")
                     End If
                 Next
             Catch exp As Exception
@@ -639,47 +639,48 @@ Public Class Form1
         t = Now
         '清理系统垃圾
         Label2.Text = "正在清理:系统垃圾文件,请稍后..."
-        ' Method 2 limits these patterns to the root of the system drive, so its subfolders are
-        ' never searched.
-        DelFiles(System.Environment.GetEnvironmentVariable("SystemDrive"), 2, "*.temp")
-        DelFiles(System.Environment.GetEnvironmentVariable("SystemDrive"), 2, "*._mp")
-        DelFiles(System.Environment.GetEnvironmentVariable("SystemDrive"), 2, "*.log")
-        DelFiles(System.Environment.GetEnvironmentVariable("SystemDrive"), 2, "*.gid")
-        DelFiles(System.Environment.GetEnvironmentVariable("SystemDrive"), 2, "*.chk")
-        DelFiles(System.Environment.GetEnvironmentVariable("SystemDrive"), 2, "*.old")
-        DelFiles(System.Environment.GetEnvironmentVariable("SystemDrive") + "\Recycled", 2, "*.*")
+        ' SearchTopLevelOnly limits these patterns to the root of the system drive, so its
+        ' subfolders are never searched.
+        DelFiles(System.Environment.GetEnvironmentVariable("SystemDrive"), FileIO.SearchOption.SearchTopLevelOnly, "*.temp")
+        DelFiles(System.Environment.GetEnvironmentVariable("SystemDrive"), FileIO.SearchOption.SearchTopLevelOnly, "*._mp")
+        DelFiles(System.Environment.GetEnvironmentVariable("SystemDrive"), FileIO.SearchOption.SearchTopLevelOnly, "*.log")
+        DelFiles(System.Environment.GetEnvironmentVariable("SystemDrive"), FileIO.SearchOption.SearchTopLevelOnly, "*.gid")
+        DelFiles(System.Environment.GetEnvironmentVariable("SystemDrive"), FileIO.SearchOption.SearchTopLevelOnly, "*.chk")
+        DelFiles(System.Environment.GetEnvironmentVariable("SystemDrive"), FileIO.SearchOption.SearchTopLevelOnly, "*.old")
+        DelFiles(System.Environment.GetEnvironmentVariable("SystemDrive") + "\Recycled", FileIO.SearchOption.SearchTopLevelOnly, "*.*")
 
-        DelFiles(System.Environment.GetEnvironmentVariable("WinDir"), 2, "*.bak")
-        DelFiles(System.Environment.GetEnvironmentVariable("WinDir"), 2, "*.tmp")
-        DelFiles(System.Environment.GetEnvironmentVariable("WinDir") + "\prefetch", 2, "*.*")
-        DelFiles(System.Environment.GetEnvironmentVariable("WinDir") + "\temp", 2, "*.*")
+        DelFiles(System.Environment.GetEnvironmentVariable("WinDir"), FileIO.SearchOption.SearchTopLevelOnly, "*.bak")
+        DelFiles(System.Environment.GetEnvironmentVariable("WinDir"), FileIO.SearchOption.SearchTopLevelOnly, "*.tmp")
+        DelFiles(System.Environment.GetEnvironmentVariable("WinDir") + "\prefetch", FileIO.SearchOption.SearchTopLevelOnly, "*.*")
+        DelFiles(System.Environment.GetEnvironmentVariable("WinDir") + "\temp", FileIO.SearchOption.SearchTopLevelOnly, "*.*")
 
         Label2.Text = "正在清理:网页历史文件,请稍后..."
         If System.Environment.OSVersion.Version.Major >= 6 Then
-            DelFiles(System.Environment.GetEnvironmentVariable("UserProfile") + "\appdata\local\microsoft\windows\explorer\", 2, "*.db")
-            DelFiles(System.Environment.GetEnvironmentVariable("UserProfile") + "\AppData\Local\Microsoft\Windows\Temporary Internet Files", 2, "*.*")
-            DelFiles(System.Environment.GetEnvironmentVariable("UserProfile") + "\AppData\Local\Microsoft\Windows\History", 2, "*.*")
+            DelFiles(System.Environment.GetEnvironmentVariable("UserProfile") + "\appdata\local\microsoft\windows\explorer\", FileIO.SearchOption.SearchTopLevelOnly, "*.db")
+            DelFiles(System.Environment.GetEnvironmentVariable("UserProfile") + "\AppData\Local\Microsoft\Windows\Temporary Internet Files", FileIO.SearchOption.SearchTopLevelOnly, "*.*")
+            DelFiles(System.Environment.GetEnvironmentVariable("UserProfile") + "\AppData\Local\Microsoft\Windows\History", FileIO.SearchOption.SearchTopLevelOnly, "*.*")
 
             Label2.Text = "正在清理:Windows临时目录,请稍后..."
-            ' Only the temp folder is searched recursively (method 3). The neighbouring history
-            ' and recent folders use 2, so only their top level is touched.
-            DelFiles(System.Environment.GetEnvironmentVariable("UserProfile") + "\AppData\Local\Temp", 3, "*.*")		'清理临时目录
+            ' Only the temp folder is searched recursively (SearchAllSubDirectories). The
+            ' neighbouring history and recent folders use SearchTopLevelOnly, so only their top level
+            ' is touched.
+            DelFiles(System.Environment.GetEnvironmentVariable("UserProfile") + "\AppData\Local\Temp", FileIO.SearchOption.SearchAllSubDirectories, "*.*")		'清理临时目录
 
             Label2.Text = "正在清理:其他目录下的垃圾,请稍后..."
-            DelFiles(System.Environment.GetEnvironmentVariable("UserProfile") + "\AppData\Roaming\Microsoft\Office\Recent", 2, "*.lnk")
+            DelFiles(System.Environment.GetEnvironmentVariable("UserProfile") + "\AppData\Roaming\Microsoft\Office\Recent", FileIO.SearchOption.SearchTopLevelOnly, "*.lnk")
         Else
-            DelFiles(System.Environment.GetEnvironmentVariable("UserProfile") + "\cookies", 2, "*.*")
-            DelFiles(System.Environment.GetEnvironmentVariable("UserProfile") + "\Recent", 2, "*.*")
-            DelFiles(System.Environment.GetEnvironmentVariable("UserProfile") + "\Local Settings\Temporary Internet Files", 2, "*.*")
+            DelFiles(System.Environment.GetEnvironmentVariable("UserProfile") + "\cookies", FileIO.SearchOption.SearchTopLevelOnly, "*.*")
+            DelFiles(System.Environment.GetEnvironmentVariable("UserProfile") + "\Recent", FileIO.SearchOption.SearchTopLevelOnly, "*.*")
+            DelFiles(System.Environment.GetEnvironmentVariable("UserProfile") + "\Local Settings\Temporary Internet Files", FileIO.SearchOption.SearchTopLevelOnly, "*.*")
 
             Label2.Text = "正在清理:Windows临时目录,请稍后..."
-            DelFiles(System.Environment.GetEnvironmentVariable("UserProfile") + "\Local Settings\Temp", 3, "*.*")		'清理临时目录
+            DelFiles(System.Environment.GetEnvironmentVariable("UserProfile") + "\Local Settings\Temp", FileIO.SearchOption.SearchAllSubDirectories, "*.*")		'清理临时目录
 
             Label2.Text = "正在清理:其他目录下的垃圾,请稍后..."
-            DelFiles(System.Environment.GetEnvironmentVariable("UserProfile") + "\Application Data\Microsoft\Office\Recent", 2, "*.lnk")
+            DelFiles(System.Environment.GetEnvironmentVariable("UserProfile") + "\Application Data\Microsoft\Office\Recent", FileIO.SearchOption.SearchTopLevelOnly, "*.lnk")
         End If
 
-        DelFiles(System.Environment.GetEnvironmentVariable("AllUsersProfile") + "\Documents\DrWatson", 2, "*.*")
+        DelFiles(System.Environment.GetEnvironmentVariable("AllUsersProfile") + "\Documents\DrWatson", FileIO.SearchOption.SearchTopLevelOnly, "*.*")
 
         '删除指定注册表项，用DOS批处理方法
         Label2.Text = "正在清理:Windows的历史痕迹,请稍后..."
@@ -743,7 +744,7 @@ Public Class Form1
             For j = 0 To strlist.GetUpperBound(0)
                 If Microsoft.VisualBasic.Right(strlist(j), 1) <> "s" Then
                     Label2.Text = "正在清理:QQ聊天临时图片,请稍后..."
-                    DelFiles(strlist(j) & "\Image", 3, "*.*")
+                    DelFiles(strlist(j) & "\Image", FileIO.SearchOption.SearchAllSubDirectories, "*.*")
                 End If
             Next
 
@@ -758,7 +759,7 @@ Public Class Form1
                 For j = 0 To UsersStr.GetUpperBound(0)
                     If Microsoft.VisualBasic.Right(UsersStr(j), 1) <> "s" Then
                         Label2.Text = "正在清理:QQ截图临时图片,请稍后..."
-                        DelFiles(UsersStr(j) & "\QQ\WinTemp\RichOle", 3, "*.*")			'清理截图时的临时图片
+                        DelFiles(UsersStr(j) & "\QQ\WinTemp\RichOle", FileIO.SearchOption.SearchAllSubDirectories, "*.*")			'清理截图时的临时图片
                     End If
                 Next
             Catch exp As Exception
@@ -767,7 +768,7 @@ Public Class Form1
                 For j = 0 To UsersStr.GetUpperBound(0)
                     If Microsoft.VisualBasic.Right(UsersStr(j), 1) <> "s" Then
                         Label2.Text = "正在清理:QQ秀临时图片,请稍后..."
-                        DelFiles(UsersStr(j) & "\QQ\WinTemp\com.tencent.qqshow", 3, "*.*")		'清理QQshow临时图片文件
+                        DelFiles(UsersStr(j) & "\QQ\WinTemp\com.tencent.qqshow", FileIO.SearchOption.SearchAllSubDirectories, "*.*")		'清理QQshow临时图片文件
                     End If
                 Next
             Catch exp As Exception
@@ -776,7 +777,7 @@ Public Class Form1
                 For j = 0 To UsersStr.GetUpperBound(0)
                     If Microsoft.VisualBasic.Right(UsersStr(j), 1) <> "s" Then
                         Label2.Text = "正在清理:QQ广告文件,请稍后..."
-                        DelFiles(UsersStr(j) & "\QQ\WinTemp\com.tencent.advertisement", 3, "*.*")
+                        DelFiles(UsersStr(j) & "\QQ\WinTemp\com.tencent.advertisement", FileIO.SearchOption.SearchAllSubDirectories, "*.*")
                     End If
                 Next
             Catch exp As Exception
