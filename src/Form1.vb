@@ -437,14 +437,14 @@ Public Class Form1
     ''' handled while it waits, and the CPU stays busy until it returns.
     ''' </summary>
     Private Sub waitSeconds(ByVal seconds As Integer)
-        Dim t As Date, e As TimeSpan
+        Dim t As Date
         t = Now
         While (Now.Subtract(t).Seconds < seconds)
             Application.DoEvents()
         End While
     End Sub
     Private Sub waitMilliSeconds(ByVal milliseconds As Integer)
-        Dim t As Date, e As TimeSpan
+        Dim t As Date
         t = Now
         While (Now.Subtract(t).Milliseconds < milliseconds)
             Application.DoEvents()
@@ -507,8 +507,7 @@ Public Class Form1
         Dim GetFileSize1, GetFileSize2, GetFileSize3 As Long
         Dim j As Integer
         j = 0
-        Dim t As Date, e As TimeSpan
-        t = Now
+        Dim t As Date
         t = Now
         Dim sw As IO.StreamWriter
 
