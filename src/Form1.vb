@@ -16,15 +16,14 @@ Public Class Form1
     Private Declare Function WritePrivateProfileString Lib "kernel32" Alias "WritePrivateProfileStringA" (ByVal lpApplicationName As String, ByVal lpKeyName As String, ByVal lpString As String, ByVal lpFileName As String) As Integer
 
     '用于读INI文件
-    Public Function GetINI(ByVal Section As String, ByVal AppName As String, ByVal lpDefault As String, ByVal FileName As String) As String
-        Dim RetVal As Integer
+    Public Function GetINI(ByVal Section As String, ByVal KeyName As String, ByVal lpDefault As String, ByVal FileName As String) As String
         Dim Temp As String = ""
 
         ' GetPrivateProfileString writes into the caller's buffer, so Temp is padded to 256
         ' characters first. Len(Temp) tells the API how much room there is, so longer values come
         ' back cut short.
         Temp = LSet(Temp, 256)
-        RetVal = GetPrivateProfileString(Section, AppName, lpDefault, Temp, Len(Temp), FileName)
+        GetPrivateProfileString(Section, KeyName, lpDefault, Temp, Len(Temp), FileName)
 
         ' The API ends the value with a NUL, and the rest of the buffer stays as spaces. For
         ' example, "abc" followed by Chr(0) gives InStr = 4, so Left(Temp, 3) = "abc".
@@ -32,11 +31,8 @@ Public Class Form1
     End Function
 
     '用于写INI文件
-    Public Function WriteINI(ByVal Section As String, ByVal AppName As String, ByVal lpDefault As String, ByVal FileName As String) As Long
-        Dim RetVal As Long
-
-        RetVal = WritePrivateProfileString(Section, AppName, lpDefault, FileName)
-        WriteINI = RetVal
+    Public Function WriteINI(ByVal Section As String, ByVal KeyName As String, ByVal lpString As String, ByVal FileName As String) As Long
+        Return WritePrivateProfileString(Section, KeyName, lpString, FileName)
     End Function
 
     ''' <summary>
